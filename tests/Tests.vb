@@ -3,7 +3,7 @@ Public Class Tests
     Public Sub MainFormShowsTabPage3()
         Using form As New FenbeVo.MainForm()
             Assert.Same(form.TabControl1, form.TabPage3.Parent)
-            Dim shown = form.FlowLayoutPanel1.Controls.Cast(Of Control)()
+            Dim shown = form.FlowLayoutPanel1.Controls
             Assert.Equal(48, shown.OfType(Of Label).Count())
             Assert.Equal(30, shown.OfType(Of FenbeVo.TextNumber).Count())
             Assert.Equal("Label78", form.Label78.Text)
